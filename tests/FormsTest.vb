@@ -1,5 +1,3 @@
-<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
-
 ''' <summary>
 ''' Each test starts as the program does: Form1's default instance is shown, so its Load runs the
 ''' licence check (no licence file here: demo mode). The data and licence files lie in a folder
