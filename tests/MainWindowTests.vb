@@ -1,7 +1,7 @@
 Public Class MainWindowTests
     Inherits FormsTest
 
-    ''' <summary>The program's start, with the main form it creates made visible.</summary>
+    ''' <summary>The program's start, handing out the main form that it creates.</summary>
     Private Class Start
         Inherits WinCE_PZEV2.My.MyApplication
 
