@@ -62,9 +62,10 @@ Partial Public Class Form1
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        Dim MyForm2_Erfassung As New Form2_Erfassung
-        MyForm2_Erfassung.Text = Button1.Text
-        MyForm2_Erfassung.ShowDialog()
+        Using MyForm2_Erfassung As New Form2_Erfassung
+            MyForm2_Erfassung.Text = Button1.Text
+            MyForm2_Erfassung.ShowDialog()
+        End Using
     End Sub
 
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
@@ -79,8 +80,9 @@ Partial Public Class Form1
     End Sub
 
     Private Sub ButtonFunction2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonFunction2.Click
-        Dim MyForm_DateTime As New Form_DateTime()
-        MyForm_DateTime.ShowDialog()
+        Using MyForm_DateTime As New Form_DateTime()
+            MyForm_DateTime.ShowDialog()
+        End Using
     End Sub
 
     Private Sub MenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem1.Click
@@ -93,9 +95,9 @@ Partial Public Class Form1
     Private Sub MenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem2.Click
         Dim l_ReplyUser As String
 
-        ' An empty reply, as from Cancel, is taken as the new user as well.
+        ' An empty reply, as from Cancel, keeps the current user.
         l_ReplyUser = InputBox("User:", "", gb_User)
-        gb_User = l_ReplyUser
+        If l_ReplyUser <> "" Then gb_User = l_ReplyUser
         LabelUser.Text = gb_User
     End Sub
 #End Region

@@ -85,8 +85,9 @@ Public Class Form2_Erfassung
     End Sub
 
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
-        Dim myForm As Form4_Erfassungsdaten = New Form4_Erfassungsdaten()
-        myForm.ShowDialog()
+        Using myForm As Form4_Erfassungsdaten = New Form4_Erfassungsdaten()
+            myForm.ShowDialog()
+        End Using
     End Sub
 
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick

@@ -37,9 +37,8 @@ Public Class Form4_Erfassungsdaten
 
         Dim sr As System.IO.StreamReader
         Try
-            ' The file is read with code page 1252, so a file written in another encoding shows
-            ' wrong characters.
-            sr = New System.IO.StreamReader(DateiName, System.Text.Encoding.GetEncoding(1252))
+            ' The file is read as UTF-8, the encoding in which Form2_Erfassung writes it.
+            sr = New System.IO.StreamReader(DateiName, System.Text.Encoding.UTF8)
         Catch ex As Exception
             MessageBox.Show("Fehler: " & ex.Message)
             Exit Sub
