@@ -2,7 +2,7 @@ Imports System.Runtime.InteropServices
 
 Public Class Form_DateTime
 
-    Private Sub ButtonExit_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonExit.Click
+    Private Sub ButtonExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonExit.Click
         Dim result As DialogResult = MessageBox.Show("Werte speichern?", Me.Text, MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button1)
         If (result = Windows.Forms.DialogResult.Yes) Then
             ' On Yes the picked date and time set the device clock; DateString needs the month
