@@ -49,9 +49,7 @@ Public Class Form4_Erfassungsdaten
         Try
             ' Peek returns -1 at end of stream, so an empty file adds no rows.
             Do While sr.Peek > -1
-                Dim myLineTmp As String
-                myLineTmp = sr.ReadLine
-                myLineArray = myLineTmp.Split(";"c)
+                myLineArray = sr.ReadLine.Split(";"c)
                 i = 0
                 DR1 = DT1.NewRow
                 For Each myLineArrayItem In myLineArray
